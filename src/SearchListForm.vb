@@ -1,0 +1,122 @@
+''' <summary>
+''' Lists every row of FCMMainForm.FcmDataSet.FirearmInfo, one list item per row, with a Refresh
+''' List menu item to rebuild it.
+''' </summary>
+Public Class SearchListForm
+
+    Private Sub SearchListForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Me.Text = AppTitle & " List"
+        Call FillFirearmsListView()
+
+    End Sub
+
+    ''' <summary>
+    ''' Rebuilds the list from the in-memory dataset; it does not reload from the database. Any
+    ''' exception is passed to ApplicationError and leaves whatever rows were added before it.
+    ''' </summary>
+    Private Sub FillFirearmsListView()
+
+        Dim Mfg, Model, GaugeCaliber, SerialNumber, ActionType, FirearmType, StockType, FinishType, SightType, YearMfg, PurchasePrice, EstimatedValue As String
+        Dim Row As DataRowCollection
+        Dim Counter As Integer
+
+        Try
+
+            FirearmsListView.Refresh()
+            ' Clear first so a refresh replaces rows instead of appending duplicates. An empty
+            ' table leaves the list empty.
+            FirearmsListView.Items.Clear()
+
+            Row = FCMMainForm.FcmDataSet.FirearmInfo.Rows
+
+            For Counter = 0 To Row.Count - 1
+
+                If Row(Counter)(0).ToString Is Nothing Then
+                    Mfg = "NA"
+                Else
+                    Mfg = Row(Counter)(0).ToString
+                End If
+                If Row(Counter)(1).ToString Is Nothing Then
+                    Model = "NA"
+                Else
+                    Model = Row(Counter)(1).ToString
+                End If
+                If Row(Counter)(2).ToString Is Nothing Then
+                    GaugeCaliber = "NA"
+                Else
+                    GaugeCaliber = Row(Counter)(16).ToString
+                End If
+                If Row(Counter)(2).ToString Is Nothing Then
+                    SerialNumber = "NA"
+                Else
+                    SerialNumber = Row(Counter)(2).ToString
+                End If
+                If Row(Counter)(3).ToString Is Nothing Then
+                    ActionType = "NA"
+                Else
+                    ActionType = Row(Counter)(3).ToString
+                End If
+                If Row(Counter)(4).ToString Is Nothing Then
+                    FirearmType = "NA"
+                Else
+                    FirearmType = Row(Counter)(4).ToString
+                End If
+                If Row(Counter)(5).ToString Is Nothing Then
+                    StockType = "NA"
+                Else
+                    StockType = Row(Counter)(5).ToString
+                End If
+                If Row(Counter)(6).ToString Is Nothing Then
+                    FinishType = "NA"
+                Else
+                    FinishType = Row(Counter)(6).ToString
+                End If
+                If Row(Counter)(7).ToString Is Nothing Then
+                    SightType = "NA"
+                Else
+                    SightType = Row(Counter)(7).ToString
+                End If
+                If Row(Counter)(8).ToString Is Nothing Then
+                    YearMfg = "NA"
+                Else
+                    YearMfg = Row(Counter)(8).ToString
+                End If
+                ' Price and value text are taken as they are, so a DBNull cell shows as empty
+                ' text.
+                PurchasePrice = Row(Counter)(9).ToString
+                EstimatedValue = Row(Counter)(10).ToString
+
+
+                With FirearmsListView
+
+                    ' SubItems must be added in the designer's column order. The first value
+                    ' becomes the item text under Mfg / Importer.
+                    With .Items.Add(Mfg)
+                        .SubItems.Add(Model)
+                        .SubItems.Add(GaugeCaliber)
+                        .SubItems.Add(SerialNumber)
+                        .SubItems.Add(ActionType)
+                        .SubItems.Add(FirearmType)
+                        .SubItems.Add(StockType)
+                        .SubItems.Add(FinishType)
+                        .SubItems.Add(SightType)
+                        .SubItems.Add(YearMfg)
+                        .SubItems.Add(PurchasePrice)
+                        .SubItems.Add(EstimatedValue)
+                    End With
+                End With
+            Next
+
+        Catch ex As Exception
+            ApplicationError()
+        End Try
+
+    End Sub
+
+    Private Sub RefreshListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshListToolStripMenuItem.Click
+
+        FillFirearmsListView()
+
+    End Sub
+End Class
