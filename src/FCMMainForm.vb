@@ -31,6 +31,20 @@ Public Class FCMMainForm
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Mono's ContainerControl.Validate does nothing. Like the .NET Framework's, this writes the
+    ''' focused control's text into its binding, so that Save Record and closing keep the edit of
+    ''' a field that the user has not left.
+    ''' </summary>
+    Public Shadows Function Validate() As Boolean
+        If ActiveControl IsNot Nothing Then
+            For Each FieldBinding As Binding In ActiveControl.DataBindings
+                FieldBinding.WriteValue()
+            Next
+        End If
+        Return True
+    End Function
+
     Sub LoadRecords()
         Try
             Me.FirearmInfoTableAdapter.Fill(Me.FcmDataSet.FirearmInfo)
@@ -65,9 +79,21 @@ Public Class FCMMainForm
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
         Try
             FirearmInfoBindingSource.AddNew()
+            ' Mono's BindingSource stays on the record it was on; the new record is the last.
+            FirearmInfoBindingSource.MoveLast()
         Catch ex As Exception
             AddRecordError()
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Mono's BindingNavigator does not read its position box. As the .NET Framework's does, this
+    ''' goes to the record whose number is typed there when Enter is pressed.
+    ''' </summary>
+    Private Sub BindingNavigatorPositionItem_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles BindingNavigatorPositionItem.KeyDown
+        If e.KeyCode = Keys.Enter AndAlso IsNumeric(BindingNavigatorPositionItem.Text) Then
+            FirearmInfoBindingSource.Position = CInt(BindingNavigatorPositionItem.Text) - 1
+        End If
     End Sub
 
     Private Sub SearchShowToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchShowToolStripButton.Click
@@ -91,12 +117,30 @@ Public Class FCMMainForm
     ''' loaded table.
     ''' </summary>
     Private Sub FCMMainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        EnableFormatting()
         'Load The Records
         LoadRecords()
         'Load the Settings
         LoadFCMSettings()
         'Fill the StringCollections with data from the database for the AutoComplete/AutoSuggest feature
         FillAutosourceTextLists()
+    End Sub
+
+    ''' <summary>
+    ''' Mono's Binding drops the designer's formattingEnabled argument. This sets it again, so that
+    ''' the prices show as currency and an empty date of sale leaves the picker as it is, and reads
+    ''' a price back from its currency text, as the .NET Framework's Binding does.
+    ''' </summary>
+    Private Sub EnableFormatting()
+        For Each FieldBinding As Binding In New Binding() {PurchasePriceTextBox.DataBindings(0), EstimatedValueTextBox.DataBindings(0), DateSoldDateTimePicker.DataBindings(0)}
+            FieldBinding.FormattingEnabled = True
+        Next
+        AddHandler PurchasePriceTextBox.DataBindings(0).Parse, AddressOf ParsePrice
+        AddHandler EstimatedValueTextBox.DataBindings(0).Parse, AddressOf ParsePrice
+    End Sub
+
+    Private Sub ParsePrice(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        e.Value = Decimal.Parse(e.Value, Globalization.NumberStyles.Any)
     End Sub
 
     ''' <summary>

@@ -1169,3 +1169,63 @@ Public Class fcmDataSet
         End Property
     End Class
 End Class
+
+Namespace fcmDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class FirearmInfoTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.Mono.Data.Sqlite.SqliteDataAdapter
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As Global.Mono.Data.Sqlite.SqliteDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    ' The connection string is read when the adapter is first used, so a caller
+                    ' may set the DataDirectory before that. The command builder writes the
+                    ' INSERT, UPDATE and DELETE commands from the table's primary key.
+                    Me._adapter = New Global.Mono.Data.Sqlite.SqliteDataAdapter("SELECT MfgImporter, Model, SerialNumber, TypeAction, TypeFirearm, TypeStock, TypeFinish, TypeSights, YearMfg, PurchasePrice, EstimatedValue, DistinguishingMarks, Notes, SoldTo, DateSold, DLNumber, GaugeCaliber FROM FirearmInfo", Global.fcm.My.MySettings.Default.fcmConnectionString)
+                    Dim builder As Global.Mono.Data.Sqlite.SqliteCommandBuilder = New Global.Mono.Data.Sqlite.SqliteCommandBuilder(Me._adapter)
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overridable Function Fill(ByVal dataTable As fcmDataSet.FirearmInfoDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Overloads Function Update(ByVal dataTable As fcmDataSet.FirearmInfoDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
+        End Function
+    End Class
+End Namespace
