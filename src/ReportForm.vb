@@ -35,6 +35,7 @@ Public Class ReportForm
         Dim ColumnWidth As Single = e.MarginBounds.Width / ColumnNames.Length
         Dim LineHeight As Single = ReportFont.GetHeight(e.Graphics)
         Dim Top As Single = e.MarginBounds.Top
+        Dim Value As Object
         Dim Text As String
 
         For Column As Integer = 0 To ColumnNames.Length - 1
@@ -44,11 +45,12 @@ Public Class ReportForm
 
         Do While NextRecord < Records.Count AndAlso Top + LineHeight <= e.MarginBounds.Bottom
             For Column As Integer = 0 To ColumnNames.Length - 1
+                Value = Records(NextRecord)(ColumnNames(Column))
                 ' Prices print as currency; an empty price prints as empty text.
-                If TypeOf Records(NextRecord)(ColumnNames(Column)) Is Decimal Then
-                    Text = FormatCurrency(Records(NextRecord)(ColumnNames(Column)))
+                If TypeOf Value Is Decimal Then
+                    Text = FormatCurrency(Value)
                 Else
-                    Text = Records(NextRecord)(ColumnNames(Column)).ToString
+                    Text = Value.ToString
                 End If
                 e.Graphics.DrawString(Text, ReportFont, Brushes.Black, New RectangleF(e.MarginBounds.Left + Column * ColumnWidth, Top, ColumnWidth, LineHeight))
             Next
