@@ -45,6 +45,14 @@ Public Class FCMMainForm
         Return True
     End Function
 
+    ''' <summary>
+    ''' Mono's Form validates every control when it closes, so that every binding writes its
+    ''' control into the record. Like the .NET Framework's, this validates only the focused one.
+    ''' </summary>
+    Public Overrides Function ValidateChildren() As Boolean
+        Return Validate()
+    End Function
+
     Sub LoadRecords()
         Try
             Me.FirearmInfoTableAdapter.Fill(Me.FcmDataSet.FirearmInfo)

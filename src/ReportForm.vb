@@ -33,13 +33,24 @@ Public Class ReportForm
 
         Dim Records As DataView = FCMMainForm.FcmDataSet.FirearmInfo.DefaultView
         Dim ColumnWidth As Single = e.MarginBounds.Width / ColumnNames.Length
-        Dim LineHeight As Single = ReportFont.GetHeight(e.Graphics)
+        ' In the page's units, a hundred to the inch: Mono's preview Graphics counts 96 to the
+        ' inch on a page of 100, and its printer Graphics is in points after the first page.
+        Dim LineHeight As Single = ReportFont.GetHeight(100)
         Dim Top As Single = e.MarginBounds.Top
         Dim Value As Object
         Dim Text As String
 
+        ' Mono's printer Graphics draws text in points and all else, the text's clip among them,
+        ' in the page's units, so a cell's text fell outside its cell and was clipped away. In
+        ' points scaled to hundredths of an inch, both agree. Mono keeps one Graphics for every
+        ' page, so the scale is set, not added to.
+        If Not FirearmsPrintDocument.PrintController.IsPreview Then
+            e.Graphics.PageUnit = GraphicsUnit.Point
+            e.Graphics.Transform = New Drawing2D.Matrix(0.72, 0, 0, 0.72, 0, 0)
+        End If
+
         For Column As Integer = 0 To ColumnNames.Length - 1
-            e.Graphics.DrawString(ColumnHeadings(Column), HeadingFont, Brushes.Black, New RectangleF(e.MarginBounds.Left + Column * ColumnWidth, Top, ColumnWidth, HeadingFont.GetHeight(e.Graphics) * 2))
+            e.Graphics.DrawString(ColumnHeadings(Column), HeadingFont, Brushes.Black, New RectangleF(e.MarginBounds.Left + Column * ColumnWidth, Top, ColumnWidth, HeadingFont.GetHeight(100) * 2))
         Next
         Top += LineHeight * 3
 
@@ -65,6 +76,9 @@ Public Class ReportForm
     Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
 
         Try
+            ' Mono's preview leaves its own controller on the document: printing goes through a
+            ' standard one, as before any preview.
+            FirearmsPrintDocument.PrintController = New System.Drawing.Printing.StandardPrintController
             FirearmsPrintDocument.Print()
         Catch ex As Exception
             ApplicationError()

@@ -77,6 +77,52 @@ Public Class ListAndReportTests
         Assert.Equal(2, ReportPages().Length)
     End Sub
 
+    ''' <summary>
+    ''' Runs Action, which prints the report, and returns the text that pdftotext's Options read
+    ''' from the PDF that CUPS's PDF printer makes of it.
+    ''' </summary>
+    Private Shared Function PrintedText(ByVal Action As Action, ByVal Options As String) As String
+        Dim Printed As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Directory.CreateDirectory(Printed)
+        Dim Before As String() = Directory.GetFiles(Printed, "*.pdf")
+        Action()
+        For Wait As Integer = 1 To 300
+            Threading.Thread.Sleep(100)
+            ' The PDF is whole once CUPS has no job left.
+            If Run("lpstat", "-o") = "" AndAlso Directory.GetFiles(Printed, "*.pdf").Length > Before.Length Then
+                Return Run("pdftotext", Options & " """ & Directory.GetFiles(Printed, "*.pdf").Except(Before).Single() & """ -")
+            End If
+        Next
+        Throw New TimeoutException("nothing was printed")
+    End Function
+
+    Private Shared Function Run(ByVal Program As String, ByVal Arguments As String) As String
+        Using Started As Process = Process.Start(New ProcessStartInfo(Program, Arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Return Started.StandardOutput.ReadToEnd()
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub PrintPrintsEveryRecordOnALineOverAsManyPagesAsThePreview()
+        Execute("INSERT INTO FirearmInfo VALUES ('SAVAGE', '99', 'N0', 'LEVER', 'RIFLE', 'WOOD', 'BLUE', 'OPEN', '1950', 450.5, 1250.75, NULL, NULL, NULL, NULL, NULL, '.300')")
+        Dim Main As FCMMainForm = ShowMain()
+        Main.PrintToolStripButton.PerformClick()
+        Application.DoEvents()
+
+        Dim Text As String = PrintedText(AddressOf Forms.ReportForm.PrintToolStripMenuItem.PerformClick, "-layout")
+        Assert.Equal({"Mfg / Model Gauge / Serial # Action Firearm Stock Finish Sight Year Mfg Purchase Est. Value", "Importer Caliber Type Type Type Type Type Price", "RUGER 10/22 .22 LR A1 SEMI " & FormatCurrency(199.99), "COLT 1911 .45 ACP C2 SEMI " & FormatCurrency(900), "SAVAGE 99 .300 N0 LEVER RIFLE WOOD BLUE OPEN 1950 " & FormatCurrency(450.5) & " " & FormatCurrency(1250.75), ChrW(12)},
+                     Text.Split(ChrW(10)).Select(Function(Line) String.Join(" ", Line.Split({" "c}, StringSplitOptions.RemoveEmptyEntries))).Where(Function(Line) Line <> ""))
+
+        For Serial As Integer = 1 To 81
+            Main.FcmDataSet.FirearmInfo.AddFirearmInfoRow("SAVAGE", "99", "N" & Serial, "LEVER", "RIFLE", "", "", "", "", 100D, 150D, "", "", "", Date.Today, "", ".300")
+        Next
+        Text = PrintedText(AddressOf Forms.ReportForm.PrintToolStripMenuItem.PerformClick, "-bbox")
+        Assert.Contains(">N81<", Text)
+        Assert.Equal(ReportPages().Length, Regex.Matches(Text, "<page ").Count)
+        ' Every page draws alike: the maker stands in one place and size on each.
+        Assert.Single(Regex.Matches(Text, "xMin=""([\d.]+)""[^>]*xMax=""([\d.]+)""[^>]*>SAVAGE<").Cast(Of Match).Select(Function(Word) CInt(Val(Word.Groups(1).Value)) & " " & CInt(Val(Word.Groups(2).Value))).Distinct())
+    End Sub
+
     <Fact>
     Public Sub PrintWithoutAPrinterShowsApplicationError()
         ShowMain()

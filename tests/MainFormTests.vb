@@ -107,23 +107,26 @@ Public Class MainFormTests
     Public Sub ClosingSavesUnsavedEdits()
         Dim Main As FCMMainForm = ShowMain()
 
+        Main.BindingNavigatorMoveLastItem.PerformClick()
         Type(Main.YearMfgTextBox, "1968")
         Main.Close()
 
         Assert.True(Main.IsDisposed)
-        Assert.Equal("1968", Execute("SELECT YearMfg FROM FirearmInfo WHERE SerialNumber = 'A1'"))
+        Assert.Equal("1968", Execute("SELECT YearMfg FROM FirearmInfo WHERE SerialNumber = 'C2'"))
+        Assert.Equal(1L, Execute("SELECT COUNT(*) FROM FirearmInfo WHERE SerialNumber = 'C2' AND DateSold IS NULL AND SoldTo IS NULL"))
     End Sub
 
     <Fact>
     Public Sub FailedSaveOnCloseAsksWhetherToExit()
         Dim Main As FCMMainForm = ShowMain()
-        Type(Main.YearMfgTextBox, "1968")
-        Execute("DROP TABLE FirearmInfo")
+        Main.BindingNavigatorAddNewItem.PerformClick()
+        Type(Main.MfgImporterTextBox, "FOXTROT")
 
-        Assert.StartsWith(AppTitle & ": There was a problem saving the new data on exit: ", MessageShownBy(AddressOf Main.Close, DialogResult.No))
+        Assert.StartsWith(AppTitle & ": There was a problem saving the new data on exit: Column 'Model' does not allow nulls.", MessageShownBy(AddressOf Main.Close, DialogResult.No))
         Assert.False(Main.IsDisposed)
         MessageShownBy(AddressOf Main.Close, DialogResult.Yes)
         Assert.True(Main.IsDisposed)
+        Assert.Equal(2L, Execute("SELECT COUNT(*) FROM FirearmInfo"))
     End Sub
 
     <Fact>
