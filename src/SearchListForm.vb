@@ -32,52 +32,52 @@ Public Class SearchListForm
 
             For Counter = 0 To Row.Count - 1
 
-                If Row(Counter)(0).ToString Is Nothing Then
+                If Row(Counter)(0) Is DBNull.Value Then
                     Mfg = "NA"
                 Else
                     Mfg = Row(Counter)(0).ToString
                 End If
-                If Row(Counter)(1).ToString Is Nothing Then
+                If Row(Counter)(1) Is DBNull.Value Then
                     Model = "NA"
                 Else
                     Model = Row(Counter)(1).ToString
                 End If
-                If Row(Counter)(2).ToString Is Nothing Then
+                If Row(Counter)(16) Is DBNull.Value Then
                     GaugeCaliber = "NA"
                 Else
                     GaugeCaliber = Row(Counter)(16).ToString
                 End If
-                If Row(Counter)(2).ToString Is Nothing Then
+                If Row(Counter)(2) Is DBNull.Value Then
                     SerialNumber = "NA"
                 Else
                     SerialNumber = Row(Counter)(2).ToString
                 End If
-                If Row(Counter)(3).ToString Is Nothing Then
+                If Row(Counter)(3) Is DBNull.Value Then
                     ActionType = "NA"
                 Else
                     ActionType = Row(Counter)(3).ToString
                 End If
-                If Row(Counter)(4).ToString Is Nothing Then
+                If Row(Counter)(4) Is DBNull.Value Then
                     FirearmType = "NA"
                 Else
                     FirearmType = Row(Counter)(4).ToString
                 End If
-                If Row(Counter)(5).ToString Is Nothing Then
+                If Row(Counter)(5) Is DBNull.Value Then
                     StockType = "NA"
                 Else
                     StockType = Row(Counter)(5).ToString
                 End If
-                If Row(Counter)(6).ToString Is Nothing Then
+                If Row(Counter)(6) Is DBNull.Value Then
                     FinishType = "NA"
                 Else
                     FinishType = Row(Counter)(6).ToString
                 End If
-                If Row(Counter)(7).ToString Is Nothing Then
+                If Row(Counter)(7) Is DBNull.Value Then
                     SightType = "NA"
                 Else
                     SightType = Row(Counter)(7).ToString
                 End If
-                If Row(Counter)(8).ToString Is Nothing Then
+                If Row(Counter)(8) Is DBNull.Value Then
                     YearMfg = "NA"
                 Else
                     YearMfg = Row(Counter)(8).ToString

@@ -11,7 +11,7 @@ Public Class ListAndReportTests
         Main.SearchShowToolStripButton.PerformClick()
         Dim List As ListView = Forms.SearchListForm.FirearmsListView
         Assert.Equal(AppTitle & " List", Forms.SearchListForm.Text)
-        Assert.Equal({"RUGER", "10/22", ".22 LR", "A1", "SEMI", "", "", "", "", "", "199.99", ""}, List.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(Cell) Cell.Text))
+        Assert.Equal({"RUGER", "10/22", ".22 LR", "A1", "SEMI", "NA", "NA", "NA", "NA", "NA", "199.99", ""}, List.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(Cell) Cell.Text))
 
         Main.BindingNavigatorMoveLastItem.PerformClick()
         Type(Main.ModelTextBox, "1911A1")
