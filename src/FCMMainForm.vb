@@ -160,7 +160,7 @@ Public Class FCMMainForm
         Try
             Dim rows As System.Data.DataRowCollection
             rows = FcmDataSet.FirearmInfo.Rows
-            Dim strMfgImporter, strModel, strCaliber, strAction, strFirearm, strStock, strFinish, strSights, strDLForFirstName As String
+            Dim strMfgImporter, strModel, strCaliber, strAction, strFirearm, strStock, strFinish, strSights, strSoldTo As String
             For i As Integer = 0 To rows.Count - 1
                 strMfgImporter = rows(i).Item(0).ToString
                 strModel = rows(i).Item(1).ToString
@@ -172,7 +172,7 @@ Public Class FCMMainForm
                 strFinish = rows(i).Item(6).ToString
                 strSights = rows(i).Item(7).ToString
                 ' Column 13 feeds the Sold To suggestions.
-                strDLForFirstName = rows(i).Item(13).ToString
+                strSoldTo = rows(i).Item(13).ToString
                 If strMfgImporter IsNot Nothing Then MfgImporterTextBox.AutoCompleteCustomSource.Add(strMfgImporter)
                 If strModel IsNot Nothing Then ModelTextBox.AutoCompleteCustomSource.Add(strModel)
                 If strCaliber IsNot Nothing Then GaugeCaliberTextBox.AutoCompleteCustomSource.Add(strCaliber)
@@ -181,7 +181,7 @@ Public Class FCMMainForm
                 If strStock IsNot Nothing Then TypeStockTextBox.AutoCompleteCustomSource.Add(strStock)
                 If strFinish IsNot Nothing Then FinishTypeTextBox.AutoCompleteCustomSource.Add(strFinish)
                 If strSights IsNot Nothing Then SightTypeTextBox.AutoCompleteCustomSource.Add(strSights)
-                If strDLForFirstName IsNot Nothing Then SoldToTextBox.AutoCompleteCustomSource.Add(strDLForFirstName)
+                If strSoldTo IsNot Nothing Then SoldToTextBox.AutoCompleteCustomSource.Add(strSoldTo)
             Next
         Catch ex As Exception
             ApplicationError()
