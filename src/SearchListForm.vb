@@ -18,7 +18,7 @@ Public Class SearchListForm
     Private Sub FillFirearmsListView()
 
         Dim Mfg, Model, GaugeCaliber, SerialNumber, ActionType, FirearmType, StockType, FinishType, SightType, YearMfg, PurchasePrice, EstimatedValue As String
-        Dim Row As DataRowCollection
+        Dim Rows As DataRowCollection
         Dim Counter As Integer
 
         Try
@@ -28,64 +28,64 @@ Public Class SearchListForm
             ' table leaves the list empty.
             FirearmsListView.Items.Clear()
 
-            Row = FCMMainForm.FcmDataSet.FirearmInfo.Rows
+            Rows = FCMMainForm.FcmDataSet.FirearmInfo.Rows
 
-            For Counter = 0 To Row.Count - 1
+            For Counter = 0 To Rows.Count - 1
 
-                If Row(Counter)(0) Is DBNull.Value Then
+                If Rows(Counter)(0) Is DBNull.Value Then
                     Mfg = "NA"
                 Else
-                    Mfg = Row(Counter)(0).ToString
+                    Mfg = Rows(Counter)(0).ToString
                 End If
-                If Row(Counter)(1) Is DBNull.Value Then
+                If Rows(Counter)(1) Is DBNull.Value Then
                     Model = "NA"
                 Else
-                    Model = Row(Counter)(1).ToString
+                    Model = Rows(Counter)(1).ToString
                 End If
-                If Row(Counter)(16) Is DBNull.Value Then
+                If Rows(Counter)(16) Is DBNull.Value Then
                     GaugeCaliber = "NA"
                 Else
-                    GaugeCaliber = Row(Counter)(16).ToString
+                    GaugeCaliber = Rows(Counter)(16).ToString
                 End If
-                If Row(Counter)(2) Is DBNull.Value Then
+                If Rows(Counter)(2) Is DBNull.Value Then
                     SerialNumber = "NA"
                 Else
-                    SerialNumber = Row(Counter)(2).ToString
+                    SerialNumber = Rows(Counter)(2).ToString
                 End If
-                If Row(Counter)(3) Is DBNull.Value Then
+                If Rows(Counter)(3) Is DBNull.Value Then
                     ActionType = "NA"
                 Else
-                    ActionType = Row(Counter)(3).ToString
+                    ActionType = Rows(Counter)(3).ToString
                 End If
-                If Row(Counter)(4) Is DBNull.Value Then
+                If Rows(Counter)(4) Is DBNull.Value Then
                     FirearmType = "NA"
                 Else
-                    FirearmType = Row(Counter)(4).ToString
+                    FirearmType = Rows(Counter)(4).ToString
                 End If
-                If Row(Counter)(5) Is DBNull.Value Then
+                If Rows(Counter)(5) Is DBNull.Value Then
                     StockType = "NA"
                 Else
-                    StockType = Row(Counter)(5).ToString
+                    StockType = Rows(Counter)(5).ToString
                 End If
-                If Row(Counter)(6) Is DBNull.Value Then
+                If Rows(Counter)(6) Is DBNull.Value Then
                     FinishType = "NA"
                 Else
-                    FinishType = Row(Counter)(6).ToString
+                    FinishType = Rows(Counter)(6).ToString
                 End If
-                If Row(Counter)(7) Is DBNull.Value Then
+                If Rows(Counter)(7) Is DBNull.Value Then
                     SightType = "NA"
                 Else
-                    SightType = Row(Counter)(7).ToString
+                    SightType = Rows(Counter)(7).ToString
                 End If
-                If Row(Counter)(8) Is DBNull.Value Then
+                If Rows(Counter)(8) Is DBNull.Value Then
                     YearMfg = "NA"
                 Else
-                    YearMfg = Row(Counter)(8).ToString
+                    YearMfg = Rows(Counter)(8).ToString
                 End If
                 ' Price and value text are taken as they are, so a DBNull cell shows as empty
                 ' text.
-                PurchasePrice = Row(Counter)(9).ToString
-                EstimatedValue = Row(Counter)(10).ToString
+                PurchasePrice = Rows(Counter)(9).ToString
+                EstimatedValue = Rows(Counter)(10).ToString
 
 
                 With FirearmsListView
