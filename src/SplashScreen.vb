@@ -1,5 +1,3 @@
-Imports System.IO
-
 Public NotInheritable Class SplashScreen
     '----------------------------------------------------------------------------------------
     ' DESCRIPTION: Standard splash screen informing the user of version and copyright info.
@@ -7,7 +5,7 @@ Public NotInheritable Class SplashScreen
     '---------------
     ' SPLASH SCREEN
     '---------------
-    Private Sub SplashScreen1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SplashScreen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Set the version information.
         If My.Application.Info.Title <> "" Then
